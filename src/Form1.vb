@@ -84,7 +84,7 @@ Public Class Form1
 
         ' Each group of 4 years contains an extra day (leap year)
         Dim YearsDiv4 As Integer = (y) \ 4
-        Dim YearsDiv25 As Integer = YearsDiv4 \ 25 ' to calculate for leap year in years divisible by 100
+        Dim YearsDiv100 As Integer = YearsDiv4 \ 25 ' to calculate for leap year in years divisible by 100
         ' Adding 200 lines the count up with 2000, the first multiple of 400 after 1800, so y =
         ' 200 gives 1.
         Dim YearsDiv400 As Integer = (y + 200) \ 400 ' add 200 years to account for leap year in years divisible by 400
@@ -93,12 +93,12 @@ Public Class Form1
         Dim IsLeapCentury As Integer = 0
         ' True only for years divisible by 400 (y = 200, 600, ...). That leap day is already
         ' counted in YearsDiv400, so it is taken out here and added back only from March on.
-        If (YearsDiv4 * 4 = y) AndAlso (YearsDiv25 * 100 = y) AndAlso ((YearsDiv400 * 400) - 200) = y Then
+        If (YearsDiv4 * 4 = y) AndAlso (YearsDiv100 * 100 = y) AndAlso ((YearsDiv400 * 400) - 200) = y Then
             IsLeapCentury = 1
         End If
 
         ' Days since 1/1/1800
-        Dim TotalDays As Integer = (365 * y) + (YearsDiv4) - YearsDiv25 + YearsDiv400 - IsLeapCentury
+        Dim TotalDays As Integer = (365 * y) + (YearsDiv4) - YearsDiv100 + YearsDiv400 - IsLeapCentury
         ' For example, 3/1/2000 gives 73048 + 59 + 0 + 1 = 73108.
         TotalDays = TotalDays + (MonthOffsets(m - 1) + d - 1)
 
