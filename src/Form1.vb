@@ -83,7 +83,7 @@ Public Class Form1
         y = y - 1800
 
         ' Each group of 4 years contains an extra day (leap year)
-        Dim YearsDiv4 As Integer = (y) \ 4
+        Dim YearsDiv4 As Integer = y \ 4
         Dim YearsDiv100 As Integer = YearsDiv4 \ 25 ' to calculate for leap year in years divisible by 100
         ' Adding 200 lines the count up with 2000, the first multiple of 400 after 1800, so y =
         ' 200 gives 1.
@@ -98,7 +98,7 @@ Public Class Form1
         End If
 
         ' Days since 1/1/1800
-        Dim TotalDays As Integer = (365 * y) + (YearsDiv4) - YearsDiv100 + YearsDiv400 - IsLeapCentury
+        Dim TotalDays As Integer = (365 * y) + YearsDiv4 - YearsDiv100 + YearsDiv400 - IsLeapCentury
         ' For example, 3/1/2000 gives 73048 + 59 + 0 + 1 = 73108.
         TotalDays = TotalDays + (MonthOffsets(m - 1) + d - 1)
 
